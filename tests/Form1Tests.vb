@@ -1,0 +1,217 @@
+Imports System.IO
+
+''' <summary>The jobs of the main window, driven through its own menus, buttons and handlers.</summary>
+Public Class Form1Tests
+    Implements IDisposable
+
+    Private ReadOnly form As New Form1()
+
+    Public Sub New()
+        form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            window.Dispose()
+        Next
+    End Sub
+
+    Private Function Spoken(action As Action) As String
+        Dim output As New StringWriter()
+        Dim original As TextWriter = Console.Out
+        Console.SetOut(output)
+        Try
+            action()
+        Finally
+            Console.SetOut(original)
+        End Try
+        Return output.ToString()
+    End Function
+
+    ''' <summary>Runs start and checks that it shows a window of type T, which is then closed.</summary>
+    Private Sub AssertOpens(Of T As Form)(start As Action)
+        start()
+        Dim window As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(w) w.Visible)
+        Assert.NotNull(window)
+        window.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub NewEmptiesTheEditor()
+        form.TextBox1.Text = "Entwurf"
+        form.DokumentLöschenToolStripMenuItem.PerformClick()
+        Assert.Equal("", form.TextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub OpenReplacesTheTextAndCancelLeavesIt()
+        Dim path As String = System.IO.Path.GetTempFileName()
+        File.WriteAllText(path, "Erste Zeile" & vbCrLf & "Zweite Zeile")
+        form.TextBox1.Text = "alt"
+
+        Assert.NotNull(CloseModal(Sub() form.ÖffnenToolStripMenuItem.PerformClick()))
+        Assert.Equal("alt", form.TextBox1.Text)
+
+        form.OpenFileDialog1.FileName = path
+        Raise(form.OpenFileDialog1, "FileOk", New System.ComponentModel.CancelEventArgs())
+        Assert.Equal("Erste Zeile" & vbCrLf & "Zweite Zeile", form.TextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheTextToTheChosenFile()
+        Dim path As String = System.IO.Path.GetTempFileName()
+        form.TextBox1.Text = "Gespeichert"
+
+        Assert.NotNull(CloseModal(Sub() form.Button8.PerformClick()))
+        Assert.NotNull(CloseModal(Sub() form.SpeichernToolStripMenuItem.PerformClick()))
+
+        form.SaveFileDialog1.FileName = path
+        Raise(form.SaveFileDialog1, "FileOk", New System.ComponentModel.CancelEventArgs())
+        Assert.Equal("Gespeichert", File.ReadAllText(path))
+    End Sub
+
+    <Fact>
+    Public Sub PrintSendsThePageToTheDefaultPrinter()
+        Dim folder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Directory.CreateDirectory(folder)
+        Dim before As Integer = Directory.GetFiles(folder, "*.pdf").Length
+        form.TextBox1.Text = "Druckprobe"
+
+        form.DruckenToolStripMenuItem.PerformClick()
+
+        Dim printed As String() = {}
+        For i As Integer = 1 To 150
+            printed = Directory.GetFiles(folder, "*.pdf").OrderBy(Function(f) File.GetLastWriteTime(f)).ToArray()
+            If printed.Length > before Then Exit For
+            Threading.Thread.Sleep(200)
+        Next
+        Assert.True(printed.Length > before, "no PDF arrived in " & folder)
+        Threading.Thread.Sleep(1000)
+        Using pdf = UglyToad.PdfPig.PdfDocument.Open(printed.Last())
+            Assert.Equal(1, pdf.NumberOfPages)
+            Assert.Contains("Druckprobe", pdf.GetPage(1).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EditMenuSelectsPastesClearsAndAppendsTheTime()
+        form.TextBox1.Text = "Hallo"
+        form.AllesMarkierenToolStripMenuItem.PerformClick()
+        Assert.Equal(5, form.TextBox1.SelectionLength)
+
+        Clipboard.SetText(" Welt")
+        form.TextBox1.Select(5, 0)
+        form.EinfügenToolStripMenuItem.PerformClick()
+        Assert.Equal("Hallo Welt", form.TextBox1.Text)
+
+        form.ZeitEinfügenToolStripMenuItem.PerformClick()
+        Dim time As String = form.TextBox1.Text.Substring("Hallo Welt ".Length)
+        Assert.StartsWith("Hallo Welt ", form.TextBox1.Text)
+        Assert.InRange(Date.Parse(time), Date.Now.AddMinutes(-1), Date.Now)
+
+        form.CopyToolStripMenuItem.PerformClick()
+        Assert.Equal("", form.TextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub StatusBarCountsTheCharacters()
+        form.TextBox1.Text = "Zwölf Zeichen"
+        Assert.Equal("13", form.ToolStripStatusLabel1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FontAndColourMenusChangeTheEditor()
+        form.FontDialog1.Font = New Font(FontFamily.GenericSerif, 20)
+        form.ColorDialog1.Color = Color.Crimson
+        CloseModal(Sub() form.FontToolStripMenuItem.PerformClick())
+        CloseModal(Sub() form.SchriftFarbeToolStripMenuItem.PerformClick())
+        Assert.Equal(20, form.TextBox1.Font.Size)
+        Assert.Equal(Color.Crimson.ToArgb(), form.TextBox1.ForeColor.ToArgb())
+    End Sub
+
+    <Fact>
+    Public Sub SavedFontAndColourComeBackAtTheNextStart()
+        ' Button3 and Button4 are hidden in the designer; their handlers save to My.Settings.
+        form.FontDialog1.Font = New Font(FontFamily.GenericMonospace, 16)
+        form.ColorDialog1.Color = Color.DarkGreen
+        CloseModal(Sub() Raise(form.Button3, "Click", EventArgs.Empty))
+        CloseModal(Sub() Raise(form.Button4, "Click", EventArgs.Empty))
+
+        Using nextStart As New Form1()
+            nextStart.Show()
+            Assert.Equal(16, nextStart.TextBox1.Font.Size)
+            Assert.Equal(Color.DarkGreen.ToArgb(), nextStart.TextBox1.ForeColor.ToArgb())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SliderSetsTheOpacity()
+        form.TrackBar1.Value = 33
+        Raise(form.TrackBar1, "Scroll", EventArgs.Empty)
+        Assert.Equal(33 / 99, form.Opacity, 2)
+    End Sub
+
+    <Fact>
+    Public Sub ReadAloudSendsTheTextToTheSpeechEngine()
+        form.TextBox1.Text = "Guten Tag"
+        Dim output As String = Spoken(Sub()
+                                          form.VorlesenToolStripMenuItem.PerformClick()
+                                          form.BtnSpeak.PerformClick()
+                                          Raise(form.TextBox1, "KeyDown", New KeyEventArgs(Keys.F1))
+                                      End Sub)
+        Assert.Equal({"Guten Tag", "Guten Tag", "Guten Tag"}, output.Split({Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries))
+    End Sub
+
+    <Fact>
+    Public Sub SpeakButtonReportsWhenNoSpeechEngineWorks()
+        Dim broken As New StringWriter()
+        broken.Dispose()
+        Dim original As TextWriter = Console.Out
+        Console.SetOut(broken)
+        Dim box As Form
+        Try
+            box = CloseModal(Sub() form.BtnSpeak.PerformClick())
+        Finally
+            Console.SetOut(original)
+        End Try
+        Assert.Equal("Sprachausgabe nicht verfügbar.", MessageOf(box))
+    End Sub
+
+    <Fact>
+    Public Sub FunctionKeysOpenTheCompanionWindows()
+        AssertOpens(Of Form3)(Sub() Raise(form.TextBox1, "KeyDown", New KeyEventArgs(Keys.F2)))
+        AssertOpens(Of Form5)(Sub() Raise(form.TextBox1, "KeyDown", New KeyEventArgs(Keys.F3)))
+        AssertOpens(Of Form4)(Sub() Raise(form.TextBox1, "KeyDown", New KeyEventArgs(Keys.F4)))
+    End Sub
+
+    <Fact>
+    Public Sub MenusAndButtonsOpenTheCompanionWindows()
+        AssertOpens(Of Form5)(Sub() form.WebToolStripMenuItem.PerformClick())
+        AssertOpens(Of Form5)(Sub() form.BtnWeb.PerformClick())
+        AssertOpens(Of Form4)(Sub() form.RechnerToolStripMenuItem.PerformClick())
+        AssertOpens(Of Form4)(Sub() form.BtnCalc.PerformClick())
+        AssertOpens(Of Form2)(Sub() form.KalenderToolStripMenuItem1.PerformClick())
+        AssertOpens(Of Form8)(Sub() form.InfoToolStripMenuItem1.PerformClick())
+        ' The Kurzbefehle item is hidden in the designer; its handler still opens the window.
+        AssertOpens(Of Form7)(Sub() Raise(form.KurzbefehleToolStripMenuItem, "Click", EventArgs.Empty))
+    End Sub
+
+    <Fact>
+    Public Sub TrayMenuOpensSpeaksCalculatesAndCloses()
+        Dim items As ToolStripItemCollection = form.NotifyIcon1.ContextMenuStrip.Items
+        form.TextBox1.Text = "Aus dem Tray"
+
+        Assert.NotNull(CloseModal(Sub() items("OpenToolStripMenuItem").PerformClick()))
+        Assert.Equal("Aus dem Tray" & Environment.NewLine, Spoken(Sub() items("PDFToolStripMenuItem").PerformClick()))
+        AssertOpens(Of Form4)(Sub() items("RechnerToolStripMenuItem1").PerformClick())
+        items("CloseToolStripMenuItem").PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub BeendenClosesTheWindow()
+        form.SchließenToolStripMenuItem.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+End Class
