@@ -4,6 +4,6 @@
 # Needs the packages cups and printer-driver-cups-pdf; run it as root before starting the program.
 set -e
 pgrep -x cupsd >/dev/null || cupsd
-for i in $(seq 1 50); do lpstat -r >/dev/null 2>&1 && break; sleep 0.2; done
+for i in $(seq 1 100); do lpstat -r 2>/dev/null | grep -qx "scheduler is running" && break; sleep 0.2; done
 lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
 lpadmin -d PDF
