@@ -9,9 +9,7 @@ Public Class CompanionTests
     Implements IDisposable
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            window.Dispose()
-        Next
+        CloseAllWindows()
     End Sub
 
     Private Function Rechner(keys As String) As String

@@ -11,9 +11,7 @@ Public Class Form1Tests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            window.Dispose()
-        Next
+        CloseAllWindows()
     End Sub
 
     Private Function Spoken(action As Action) As String
@@ -164,6 +162,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SpeakButtonReportsWhenNoSpeechEngineWorks()
+        ' With its output closed, the speech stand-in fails as a missing engine would.
         Dim broken As New StringWriter()
         broken.Dispose()
         Dim original As TextWriter = Console.Out

@@ -35,6 +35,13 @@ Friend Module Ui
         Return seen
     End Function
 
+    ''' <summary>Closes every window a test left open, so the next test starts clean.</summary>
+    Sub CloseAllWindows()
+        For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            window.Dispose()
+        Next
+    End Sub
+
     ''' <summary>The text a Mono message box shows.</summary>
     Function MessageOf(box As Form) As String
         Return box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)
