@@ -62,9 +62,8 @@ Public Class Form1
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
-        ' The dialog result is not checked. On Cancel, the font the dialog last held is applied
-        ' and saved again.
-        FontDialog1.ShowDialog()
+        ' On Cancel the editor keeps its font and the settings stay as they are.
+        If FontDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         TextBox1.Font = FontDialog1.Font
         ' Save writes the settings at once, so the choice survives a crash.
         My.Settings.font = FontDialog1.Font
@@ -74,8 +73,8 @@ Public Class Form1
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
 
-        ' As with the font, Cancel reapplies and saves the colour the dialog last held.
-        ColorDialog1.ShowDialog()
+        ' As with the font, Cancel keeps the colour and the settings as they are.
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         TextBox1.ForeColor = ColorDialog1.Color
         My.Settings.color = ColorDialog1.Color
         My.Settings.Save()
@@ -84,7 +83,7 @@ Public Class Form1
 
     Private Sub FontToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FontToolStripMenuItem.Click
 
-        FontDialog1.ShowDialog()
+        If FontDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         TextBox1.Font = FontDialog1.Font
 
 
@@ -92,7 +91,7 @@ Public Class Form1
 
     Private Sub SchriftFarbeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SchriftFarbeToolStripMenuItem.Click
 
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         TextBox1.ForeColor = ColorDialog1.Color
 
 

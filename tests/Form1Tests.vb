@@ -121,6 +121,14 @@ Public Class Form1Tests
     Public Sub FontAndColourMenusChangeTheEditor()
         form.FontDialog1.Font = New Font(FontFamily.GenericSerif, 20)
         form.ColorDialog1.Color = Color.Crimson
+        CloseModal(Sub() form.FontToolStripMenuItem.PerformClick(), DialogResult.OK)
+        CloseModal(Sub() form.SchriftFarbeToolStripMenuItem.PerformClick(), DialogResult.OK)
+        Assert.Equal(20, form.TextBox1.Font.Size)
+        Assert.Equal(Color.Crimson.ToArgb(), form.TextBox1.ForeColor.ToArgb())
+
+        ' Cancel leaves the editor as it is.
+        form.FontDialog1.Font = New Font(FontFamily.GenericSerif, 16)
+        form.ColorDialog1.Color = Color.Navy
         CloseModal(Sub() form.FontToolStripMenuItem.PerformClick())
         CloseModal(Sub() form.SchriftFarbeToolStripMenuItem.PerformClick())
         Assert.Equal(20, form.TextBox1.Font.Size)
@@ -132,13 +140,20 @@ Public Class Form1Tests
         ' Button3 and Button4 are hidden in the designer; their handlers save to My.Settings.
         form.FontDialog1.Font = New Font(FontFamily.GenericMonospace, 16)
         form.ColorDialog1.Color = Color.DarkGreen
-        CloseModal(Sub() Raise(form.Button3, "Click", EventArgs.Empty))
-        CloseModal(Sub() Raise(form.Button4, "Click", EventArgs.Empty))
+        CloseModal(Sub() Raise(form.Button3, "Click", EventArgs.Empty), DialogResult.OK)
+        CloseModal(Sub() Raise(form.Button4, "Click", EventArgs.Empty), DialogResult.OK)
 
         Using nextStart As New Form1()
             nextStart.Show()
             Assert.Equal(16, nextStart.TextBox1.Font.Size)
             Assert.Equal(Color.DarkGreen.ToArgb(), nextStart.TextBox1.ForeColor.ToArgb())
+
+            ' Cancel in the new session keeps the restored font and colour, shown and saved.
+            CloseModal(Sub() Raise(nextStart.Button3, "Click", EventArgs.Empty))
+            CloseModal(Sub() Raise(nextStart.Button4, "Click", EventArgs.Empty))
+            Assert.Equal(16, nextStart.TextBox1.Font.Size)
+            Assert.Equal(16, EvveMex.My.MySettings.Default.font.Size)
+            Assert.Equal(Color.DarkGreen.ToArgb(), EvveMex.My.MySettings.Default.color.ToArgb())
         End Using
     End Sub
 

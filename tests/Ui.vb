@@ -13,10 +13,10 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' Runs action; the first modal window it opens is closed with Cancel. Returns that window, or
-    ''' Nothing when none opened.
+    ''' Runs action; the first modal window it opens is closed with answer (Cancel unless told).
+    ''' Returns that window, or Nothing when none opened.
     ''' </summary>
-    Function CloseModal(action As Action) As Form
+    Function CloseModal(action As Action, Optional answer As DialogResult = DialogResult.Cancel) As Form
         Dim seen As Form = Nothing
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
@@ -24,7 +24,7 @@ Friend Module Ui
                                        If window.Modal Then
                                            seen = window
                                            timer.Stop()
-                                           window.DialogResult = DialogResult.Cancel
+                                           window.DialogResult = answer
                                            Exit For
                                        End If
                                    Next
