@@ -281,11 +281,24 @@ Public Class Form1
         PrintDocument1.Print()
     End Sub
 
+    Private printRest As String
+
     Private Sub PrintDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
-        ' The whole text is drawn once at (10,10) in 12 pt bold black. HasMorePages is never set,
-        ' so the job always has one page.
-        e.Graphics.DrawString(TextBox1.Text, New Font("FontDialog1.Font", 12, FontStyle.Bold), Brushes.Black, 10, 10)
+        ' The text is drawn in 12 pt bold black in the font dialog's family, wrapped inside the page
+        ' margins. What does not fit is kept for the next page until the whole text is printed.
+        ' The margins come in hundredths of an inch and are drawn in points, which Mono's text drawing
+        ' also keeps to.
+        Dim printFont As New Font(FontDialog1.Font.FontFamily, 12, FontStyle.Bold)
+        Dim area As New RectangleF(e.MarginBounds.X * 0.72F, e.MarginBounds.Y * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        If printRest Is Nothing Then printRest = TextBox1.Text
+        Dim fitted, lines As Integer
+        e.Graphics.MeasureString(printRest, printFont, area.Size, New StringFormat(StringFormatFlags.LineLimit), fitted, lines)
+        e.Graphics.DrawString(printRest.Substring(0, fitted), printFont, Brushes.Black, area)
+        printRest = printRest.Substring(fitted)
+        e.HasMorePages = printRest <> ""
+        If Not e.HasMorePages Then printRest = Nothing
     End Sub
 
     Private Sub CopyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem.Click

@@ -68,26 +68,46 @@ Public Class Form1Tests
         Assert.Equal("Gespeichert", File.ReadAllText(path))
     End Sub
 
-    <Fact>
-    Public Sub PrintSendsThePageToTheDefaultPrinter()
+    ''' <summary>Prints text through Datei › Drucken and opens the PDF the cups-pdf printer writes.</summary>
+    Private Function Printed(text As String) As UglyToad.PdfPig.PdfDocument
         Dim folder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Directory.CreateDirectory(folder)
         Dim before As Integer = Directory.GetFiles(folder, "*.pdf").Length
-        form.TextBox1.Text = "Druckprobe"
+        form.TextBox1.Text = text
 
         form.DruckenToolStripMenuItem.PerformClick()
 
-        Dim printed As String() = {}
+        Dim pdfs As String() = {}
         For i As Integer = 1 To 150
-            printed = Directory.GetFiles(folder, "*.pdf").OrderBy(Function(f) File.GetLastWriteTime(f)).ToArray()
-            If printed.Length > before Then Exit For
+            pdfs = Directory.GetFiles(folder, "*.pdf").OrderBy(Function(f) File.GetLastWriteTime(f)).ToArray()
+            If pdfs.Length > before Then Exit For
             Threading.Thread.Sleep(200)
         Next
-        Assert.True(printed.Length > before, "no PDF arrived in " & folder)
+        Assert.True(pdfs.Length > before, "no PDF arrived in " & folder)
         Threading.Thread.Sleep(1000)
-        Using pdf = UglyToad.PdfPig.PdfDocument.Open(printed.Last())
+        Return UglyToad.PdfPig.PdfDocument.Open(pdfs.Last())
+    End Function
+
+    <Fact>
+    Public Sub PrintSendsThePageToTheDefaultPrinter()
+        Using pdf = Printed("Druckprobe")
             Assert.Equal(1, pdf.NumberOfPages)
             Assert.Contains("Druckprobe", pdf.GetPage(1).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrintWrapsLongLinesAndGoesOnToMorePagesInTheChosenFont()
+        form.FontDialog1.Font = New Font("DejaVu Serif", 16)
+        Dim longLine As String = String.Join(" ", Enumerable.Range(1, 40).Select(Function(i) "wort" & i))
+        Dim lines As String = String.Join(vbCrLf, Enumerable.Range(1, 70).Select(Function(i) "Zeile" & i))
+        Using pdf = Printed(longLine & vbCrLf & lines & vbCrLf & "Ende")
+            Dim text As String = String.Concat(pdf.GetPages().Select(Function(page) page.Text))
+            Assert.True(pdf.NumberOfPages > 1)
+            Assert.Contains("wort40", text)
+            Assert.Contains("Zeile70", text)
+            Assert.Contains("Ende", pdf.GetPage(pdf.NumberOfPages).Text)
+            Assert.Contains(form.FontDialog1.Font.FontFamily.Name.Replace(" ", ""), pdf.GetPage(1).Letters(0).FontName)
         End Using
     End Sub
 
