@@ -101,7 +101,7 @@ Partial Class Form1
         '
         Me.SaveFileDialog1.DefaultExt = "rtf"
         Me.SaveFileDialog1.FileName = ".rtf"
-        Me.SaveFileDialog1.Filter = "TXT*|.txt|RTF*|.rtf|HTML*|.html|XML*|.xml|JAVA Script*|.js|PHP*|.php|CSS*|.css"
+        Me.SaveFileDialog1.Filter = "TXT*|*.txt|RTF*|*.rtf|HTML*|*.html|XML*|*.xml|JAVA Script*|*.js|PHP*|*.php|CSS*|*.css"
         '
         'TextBox1
         '
