@@ -34,7 +34,7 @@ Partial Class Form1
         Me.Button5 = New System.Windows.Forms.Button()
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.PDFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SpeakTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RechnerToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Button6 = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
@@ -47,7 +47,7 @@ Partial Class Form1
         Me.SchriftToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AllesMarkierenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EinfügenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AllesLöschenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ZeitEinfügenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BearbeitenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -153,15 +153,15 @@ Partial Class Form1
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem, Me.PDFToolStripMenuItem, Me.RechnerToolStripMenuItem1, Me.CloseToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem, Me.SpeakTextToolStripMenuItem, Me.RechnerToolStripMenuItem1, Me.CloseToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(131, 92)
         '
-        'PDFToolStripMenuItem
+        'SpeakTextToolStripMenuItem
         '
-        Me.PDFToolStripMenuItem.Name = "PDFToolStripMenuItem"
-        Me.PDFToolStripMenuItem.Size = New System.Drawing.Size(130, 22)
-        Me.PDFToolStripMenuItem.Text = "Speak Text"
+        Me.SpeakTextToolStripMenuItem.Name = "SpeakTextToolStripMenuItem"
+        Me.SpeakTextToolStripMenuItem.Size = New System.Drawing.Size(130, 22)
+        Me.SpeakTextToolStripMenuItem.Text = "Speak Text"
         '
         'RechnerToolStripMenuItem1
         '
@@ -242,7 +242,7 @@ Partial Class Form1
         '
         'SchriftToolStripMenuItem
         '
-        Me.SchriftToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AllesMarkierenToolStripMenuItem, Me.EinfügenToolStripMenuItem, Me.CopyToolStripMenuItem, Me.ZeitEinfügenToolStripMenuItem})
+        Me.SchriftToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AllesMarkierenToolStripMenuItem, Me.EinfügenToolStripMenuItem, Me.AllesLöschenToolStripMenuItem, Me.ZeitEinfügenToolStripMenuItem})
         Me.SchriftToolStripMenuItem.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SchriftToolStripMenuItem.ForeColor = System.Drawing.SystemColors.ControlLightLight
         Me.SchriftToolStripMenuItem.Name = "SchriftToolStripMenuItem"
@@ -261,11 +261,11 @@ Partial Class Form1
         Me.EinfügenToolStripMenuItem.Size = New System.Drawing.Size(199, 26)
         Me.EinfügenToolStripMenuItem.Text = "Einfügen"
         '
-        'CopyToolStripMenuItem
+        'AllesLöschenToolStripMenuItem
         '
-        Me.CopyToolStripMenuItem.Name = "CopyToolStripMenuItem"
-        Me.CopyToolStripMenuItem.Size = New System.Drawing.Size(199, 26)
-        Me.CopyToolStripMenuItem.Text = "Alles löschen"
+        Me.AllesLöschenToolStripMenuItem.Name = "AllesLöschenToolStripMenuItem"
+        Me.AllesLöschenToolStripMenuItem.Size = New System.Drawing.Size(199, 26)
+        Me.AllesLöschenToolStripMenuItem.Text = "Alles löschen"
         '
         'ZeitEinfügenToolStripMenuItem
         '
@@ -554,7 +554,7 @@ Partial Class Form1
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents CloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PDFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpeakTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Button6 As System.Windows.Forms.Button
@@ -572,7 +572,7 @@ Partial Class Form1
     Friend WithEvents EinfügenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DruckenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
-    Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AllesLöschenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents InfoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem

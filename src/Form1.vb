@@ -137,10 +137,7 @@ Public Class Form1
         Close()
     End Sub
 
-    ''' <summary>
-    ''' In the tray menu this item is captioned "Speak Text".
-    ''' </summary>
-    Private Sub PDFToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PDFToolStripMenuItem.Click
+    Private Sub SpeakTextToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SpeakTextToolStripMenuItem.Click
         Dim objVoice
         objVoice = CreateObject("sapi.spvoice")
         objVoice.speak(TextBox1.Text)
@@ -301,9 +298,8 @@ Public Class Form1
         If Not e.HasMorePages Then printRest = Nothing
     End Sub
 
-    Private Sub CopyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem.Click
+    Private Sub AllesLöschenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AllesLöschenToolStripMenuItem.Click
 
-        ' This item's caption is "Alles löschen", so it clears the text rather than copying.
         TextBox1.Clear()
     End Sub
 

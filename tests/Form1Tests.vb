@@ -127,7 +127,7 @@ Public Class Form1Tests
         Assert.StartsWith("Hallo Welt ", form.TextBox1.Text)
         Assert.InRange(Date.Parse(time), Date.Now.AddMinutes(-1), Date.Now)
 
-        form.CopyToolStripMenuItem.PerformClick()
+        form.AllesLöschenToolStripMenuItem.PerformClick()
         Assert.Equal("", form.TextBox1.Text)
     End Sub
 
@@ -236,7 +236,7 @@ Public Class Form1Tests
         form.TextBox1.Text = "Aus dem Tray"
 
         Assert.NotNull(CloseModal(Sub() items("OpenToolStripMenuItem").PerformClick()))
-        Assert.Equal("Aus dem Tray" & Environment.NewLine, Spoken(Sub() items("PDFToolStripMenuItem").PerformClick()))
+        Assert.Equal("Aus dem Tray" & Environment.NewLine, Spoken(Sub() items("SpeakTextToolStripMenuItem").PerformClick()))
         AssertOpens(Of Form4)(Sub() items("RechnerToolStripMenuItem1").PerformClick())
         items("CloseToolStripMenuItem").PerformClick()
         Assert.True(form.IsDisposed)
