@@ -44,12 +44,12 @@ Partial Class Form1
         Me.Button3 = New System.Windows.Forms.Button()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.DateiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SchriftToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BearbeitenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AllesMarkierenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EinfügenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AllesLöschenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ZeitEinfügenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.BearbeitenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SchriftToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KurzbefehleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -224,7 +224,7 @@ Partial Class Form1
         Me.MenuStrip1.AutoSize = False
         Me.MenuStrip1.BackColor = System.Drawing.SystemColors.ActiveCaption
         Me.MenuStrip1.ImageScalingSize = New System.Drawing.Size(50, 50)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DateiToolStripMenuItem, Me.SchriftToolStripMenuItem, Me.BearbeitenToolStripMenuItem, Me.ToolsToolStripMenuItem, Me.InfoToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DateiToolStripMenuItem, Me.BearbeitenToolStripMenuItem, Me.SchriftToolStripMenuItem, Me.ToolsToolStripMenuItem, Me.InfoToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1115, 37)
@@ -240,14 +240,14 @@ Partial Class Form1
         Me.DateiToolStripMenuItem.Size = New System.Drawing.Size(63, 33)
         Me.DateiToolStripMenuItem.Text = "Datei"
         '
-        'SchriftToolStripMenuItem
+        'BearbeitenToolStripMenuItem
         '
-        Me.SchriftToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AllesMarkierenToolStripMenuItem, Me.EinfügenToolStripMenuItem, Me.AllesLöschenToolStripMenuItem, Me.ZeitEinfügenToolStripMenuItem})
-        Me.SchriftToolStripMenuItem.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SchriftToolStripMenuItem.ForeColor = System.Drawing.SystemColors.ControlLightLight
-        Me.SchriftToolStripMenuItem.Name = "SchriftToolStripMenuItem"
-        Me.SchriftToolStripMenuItem.Size = New System.Drawing.Size(105, 33)
-        Me.SchriftToolStripMenuItem.Text = "Bearbeiten"
+        Me.BearbeitenToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AllesMarkierenToolStripMenuItem, Me.EinfügenToolStripMenuItem, Me.AllesLöschenToolStripMenuItem, Me.ZeitEinfügenToolStripMenuItem})
+        Me.BearbeitenToolStripMenuItem.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BearbeitenToolStripMenuItem.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.BearbeitenToolStripMenuItem.Name = "BearbeitenToolStripMenuItem"
+        Me.BearbeitenToolStripMenuItem.Size = New System.Drawing.Size(105, 33)
+        Me.BearbeitenToolStripMenuItem.Text = "Bearbeiten"
         '
         'AllesMarkierenToolStripMenuItem
         '
@@ -273,14 +273,14 @@ Partial Class Form1
         Me.ZeitEinfügenToolStripMenuItem.Size = New System.Drawing.Size(199, 26)
         Me.ZeitEinfügenToolStripMenuItem.Text = "Zeit einfügen"
         '
-        'BearbeitenToolStripMenuItem
+        'SchriftToolStripMenuItem
         '
-        Me.BearbeitenToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FontToolStripMenuItem, Me.SchriftFarbeToolStripMenuItem})
-        Me.BearbeitenToolStripMenuItem.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BearbeitenToolStripMenuItem.ForeColor = System.Drawing.SystemColors.ControlLightLight
-        Me.BearbeitenToolStripMenuItem.Name = "BearbeitenToolStripMenuItem"
-        Me.BearbeitenToolStripMenuItem.Size = New System.Drawing.Size(72, 33)
-        Me.BearbeitenToolStripMenuItem.Text = "Schrift"
+        Me.SchriftToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FontToolStripMenuItem, Me.SchriftFarbeToolStripMenuItem})
+        Me.SchriftToolStripMenuItem.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SchriftToolStripMenuItem.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.SchriftToolStripMenuItem.Name = "SchriftToolStripMenuItem"
+        Me.SchriftToolStripMenuItem.Size = New System.Drawing.Size(72, 33)
+        Me.SchriftToolStripMenuItem.Text = "Schrift"
         '
         'ToolsToolStripMenuItem
         '
@@ -545,7 +545,7 @@ Partial Class Form1
     Friend WithEvents SpeichernToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog
     Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
-    Friend WithEvents BearbeitenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SchriftToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SchriftFarbeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
@@ -565,7 +565,7 @@ Partial Class Form1
     Friend WithEvents KurzbefehleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Button7 As System.Windows.Forms.Button
     Friend WithEvents RechnerToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SchriftToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BearbeitenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DokumentLöschenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AllesMarkierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VorlesenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

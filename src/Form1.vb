@@ -245,7 +245,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub BearbeitenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BearbeitenToolStripMenuItem.Click
+    Private Sub SchriftToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SchriftToolStripMenuItem.Click
 
     End Sub
 
