@@ -99,9 +99,9 @@ Public Class Form1
 
 
     Private Sub TrackBar1_Scroll_1(sender As Object, e As EventArgs) Handles TrackBar1.Scroll
-        ' The track bar runs from 30 to 99, so dividing by 99 gives an opacity from about 0.30
+        ' The track bar runs from 30 to 99, so dividing by its maximum gives an opacity from about 0.30
         ' (30/99) up to exactly 1.0 at 99. The form can never become fully transparent.
-        Me.Opacity = TrackBar1.Value / 99
+        Me.Opacity = TrackBar1.Value / TrackBar1.Maximum
     End Sub
 
     Private Sub KalenderToolStripMenuItem_Click(sender As Object, e As EventArgs)
