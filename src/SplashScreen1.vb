@@ -2,22 +2,17 @@ Public NotInheritable Class SplashScreen1
 
     Private Sub SplashScreen1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         '   Set the title of the application.
-        Dim ApplicationTitle As String
         If My.Application.Info.Title <> "" Then
-            ApplicationTitle = My.Application.Info.Title
+            Me.ApplicationTitle.Text = My.Application.Info.Title
         Else
             ' With no assembly title set, the assembly name is shown instead, minus any text after
             ' its last dot.
-            ApplicationTitle = System.IO.Path.GetFileNameWithoutExtension(My.Application.Info.AssemblyName)
+            Me.ApplicationTitle.Text = System.IO.Path.GetFileNameWithoutExtension(My.Application.Info.AssemblyName)
         End If
-        ' This replaces the title text set in the designer.
-        Me.ApplicationTitle.Text = ApplicationTitle
 
         '   Format the version information using the text set into the VersionLabel control
         '       at design time as the formatting string.  This allows for effective
         '       localization if desired.
-        '   Build and format the version information using the text in the VersionLabel
-        '       control on the splash screen.
         Me.Version.Text = System.String.Format(Me.Version.Text, My.Application.Info.Version.Major, My.Application.Info.Version.Minor)
 
         '   Copyright info
